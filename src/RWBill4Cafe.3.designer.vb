@@ -1,0 +1,4 @@
+Partial Public Class RWBill4Cafe
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
