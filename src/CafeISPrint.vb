@@ -288,7 +288,7 @@ Public Class CafeISPrint
             Dim ProductRatePrecison As String = Helper.GetPrecision4Reports
             lineNumber = "15"
             ' Bill No / Date
-            objTemplate.CellDCNo.Text = "CST/VAT/TAX : " & Print_TransactionSeries & BillNumber
+            objTemplate.CellDCNo.Text = "CST/VAT/TAX : " & BillNumber
             objTemplate.CellDate.Text = " Invoice Date : " & billHeaderNode.Attributes("BillDate").Value
 
             'bind
