@@ -5,9 +5,10 @@ Imports ExampleHost
 Imports Npgsql
 Imports Xunit
 
-''' <summary>Loads bills.sql once into the database that the example's web.config names.</summary>
+''' <summary>Loads bills.sql once into the database that the example's web.config names, and clears the sites of earlier runs.</summary>
 Public Class BillRows
     Public Sub New()
+        If Directory.Exists(CafeISPrintTests.Sites) Then Directory.Delete(CafeISPrintTests.Sites, True)
         Dim config = XDocument.Load(Path.Combine(CafeISPrintTests.Here, "web.config"))
         Using con As New NpgsqlConnection(config.<configuration>.<connectionStrings>.<add>.@connectionString)
             con.Open()
@@ -24,11 +25,13 @@ Public Class CafeISPrintTests
 
     Friend Shared ReadOnly Here As String = AppDomain.CurrentDomain.BaseDirectory
 
+    Friend Shared ReadOnly Sites As String = Path.Combine(Path.GetTempPath(), "isprint-test-sites")
+
     Private Const TermsText As String = "Goods once sent are not taken back."
 
     ''' <summary>A site: the example's web.config, bin/ with the host and the plug-in, and with files, a logo and a terms file.</summary>
     Private Shared Function MakeSite(Optional ByVal withFiles As Boolean = False) As String
-        Dim site As String = Path.Combine(Path.GetTempPath(), "isprint-" & Guid.NewGuid().ToString("N"))
+        Dim site As String = Path.Combine(Sites, Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(site, "bin"))
         For Each file As String In Directory.GetFiles(Here)
             If file.EndsWith(".dll") OrElse file.EndsWith(".exe") Then
