@@ -145,9 +145,9 @@ Public Class CafeISPrint
 
                 page5 = System.Web.HttpContext.Current.Server.MapPath("..\isprint\Terms\Terms.txt")
             End If
-            ' The terms text is loaded only when the file exists and its mapped path contains no
-            ' space. Otherwise the declaration label is left as designed.
-            If page5 IsNot Nothing AndAlso page5.Contains(" ") = False Then
+            ' The terms text is loaded only when the file exists. Otherwise the declaration label
+            ' is left as designed.
+            If page5 IsNot Nothing Then
                 Using sr As New StreamReader(page5)
                     Dim sReader As String = sr.ReadToEnd()
 

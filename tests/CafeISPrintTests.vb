@@ -30,8 +30,8 @@ Public Class CafeISPrintTests
     Private Const TermsText As String = "Goods once sent are not taken back."
 
     ''' <summary>A site: the example's web.config, bin/ with the host and the plug-in, and with files, a logo and a terms file.</summary>
-    Private Shared Function MakeSite(Optional ByVal withFiles As Boolean = False) As String
-        Dim site As String = Path.Combine(Sites, Guid.NewGuid().ToString("N"))
+    Private Shared Function MakeSite(Optional ByVal withFiles As Boolean = False, Optional ByVal namePrefix As String = "") As String
+        Dim site As String = Path.Combine(Sites, namePrefix & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(site, "bin"))
         For Each file As String In Directory.GetFiles(Here)
             If file.EndsWith(".dll") OrElse file.EndsWith(".exe") Then
@@ -102,9 +102,11 @@ Public Class CafeISPrintTests
         Assert.Equal("Line: D4 | Green Tea | 35.000 | 3 | Box | VAT 5% | 33.333 | 0.000 | 100.000", Lines(printed)(0))
     End Sub
 
-    <Fact>
-    Public Sub SiteWithLogoAndTerms_FillsPictureAndDeclaration()
-        Dim printed As String = PrintHost.Create(MakeSite(withFiles:=True)).Print(901, "IS", 42, #11/30/2026#)
+    <Theory>
+    <InlineData("")>
+    <InlineData("site with spaces ")>
+    Public Sub SiteWithLogoAndTerms_FillsPictureAndDeclaration(ByVal namePrefix As String)
+        Dim printed As String = PrintHost.Create(MakeSite(withFiles:=True, namePrefix:=namePrefix)).Print(901, "IS", 42, #11/30/2026#)
 
         Assert.Contains(Shown("lblDeclaration", TermsText), printed)
         Assert.Contains(Shown("XrPictureBox1", "image 40x20"), printed)
