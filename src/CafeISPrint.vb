@@ -46,12 +46,10 @@ Public Class CafeISPrint
         Dim AddressString As New StringBuilder
 
         Try
-            Dim lineNumber As String = "1"
             Dim objTemplate As New RWBill4Cafe
             ParamTable = New Hashtable
             Con = Helper.GetConnection()
             Con.Open()
-            lineNumber = "2"
             Dim tempXml As String = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
             Dim StoreDetailsXml As XmlDocument
             ' The procedure returns either the XML or an error text. Anything without the root tag
@@ -62,7 +60,6 @@ Public Class CafeISPrint
             Else
                 Throw New ApplicationException(tempXml + "-ssp_GetStoreDetails4PrintOut")
             End If
-            lineNumber = "3"
             Dim StoreNode As XmlNode = StoreDetailsXml.SelectSingleNode("//StoreDetails/Store")
             Dim ProductValPrecision As String = StoreNode.Attributes("Precision").Value
             Dim ProductRatePrecision As String = StoreNode.Attributes("Precision").Value
@@ -76,14 +73,12 @@ Public Class CafeISPrint
             Dim BillNumber As String = TransactionSeries & TransactionNumber
 
             Dim ResultBillCopyHeader As String = ISBillHelper.GetBillCopyHeader4Print(Con, ParamTable)
-            lineNumber = "4"
             ParamTable.Add("BDate", TransactionDate)
             ParamTable.Add("BSeries", TransactionSeries)
             ParamTable.Add("BNumber", TransactionNumber)
             ParamTable.Add("SCode", Print_StoreCode)
 
             Dim ResultBillCopyDetail As String = ISBillHelper.GetBillCopyDetail4Print(Con, ParamTable, ProductValPrecision, ProductRatePrecision)
-            lineNumber = "5"
 
             Dim BillCopyHeaderDoc As XmlDocument
             Dim BillCopyDetailDoc As XmlDocument
@@ -102,7 +97,6 @@ Public Class CafeISPrint
                 Throw New ApplicationException(ResultBillCopyDetail + " - ssp_BillCopyDetail4Print")
             End If
 
-            lineNumber = "5"
             ' Product lines become DS.Tables(0). The layout binds to it through the "Products"
             ' member and field paths.
             Dim readStream As StringReader = New StringReader(ResultBillCopyDetail)
@@ -110,9 +104,7 @@ Public Class CafeISPrint
             DS.ReadXml(readStream)
 
             Dim billHeaderNode As XmlNode = BillCopyHeaderDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-            lineNumber = "6"
             Dim billDetailsNode As XmlNodeList = BillCopyDetailDoc.DocumentElement.SelectNodes("//BillInfo/Product")
-            lineNumber = "7"
             Dim storeBrandName As String
             ' The brand name falls back to the store name when the brand attribute is empty.
             If StoreNode.Attributes("StoreBrandName").Value <> "" Then
@@ -158,7 +150,6 @@ Public Class CafeISPrint
             objTemplate.CellDespatch.Text = "Despatched Through  : " & billHeaderNode.Attributes("Transport").Value
 
             Dim cityName As String = StoreNode.Attributes("CityName").Value
-            lineNumber = "9"
             objTemplate.cellStoreBrandName.Text = storeBrandName
             Dim billToAddress As StringBuilder = New StringBuilder()
             billToAddress.Append(StoreNode.Attributes("StoreName").Value + vbCrLf)
@@ -191,7 +182,6 @@ Public Class CafeISPrint
                 billToAddress.Append("CST : " & StoreNode.Attributes("CSTNumber").Value + vbCrLf)
             End If
             objTemplate.CellStoreAddress.Text = billToAddress.ToString()
-            lineNumber = "10"
             ' From here StoreNode and cityName are replaced by the receiving store, so the sender
             ' address must already be built above this point.
             If Val(billHeaderNode.Attributes("CustomerCode").Value) <> 0 Then
@@ -203,7 +193,6 @@ Public Class CafeISPrint
                 Else
                     Throw New ApplicationException(tempXml + "-ssp_GetStoreDetails4PrintOut")
                 End If
-                lineNumber = "11"
                 StoreNode = StoreDetailsXml.SelectSingleNode("//StoreDetails/Store")
                 cityName = ""
                 cityName = StoreNode.Attributes("CityName").Value
@@ -246,7 +235,6 @@ Public Class CafeISPrint
                 End If
                 objTemplate.cellCusAddress.Text = AddressString.ToString()
             End If
-            lineNumber = "12"
             Dim dtTax As DataTable = New DataTable("TaxTable")
             dtTax.Columns.Add(New DataColumn("TaxDesc", System.Type.[GetType]("System.String")))
             dtTax.Columns.Add(New DataColumn("TaxAmt", System.Type.[GetType]("System.Decimal")))
@@ -254,7 +242,6 @@ Public Class CafeISPrint
             primaryKey(0) = dtTax.Columns("TaxDesc")
             dtTax.PrimaryKey = primaryKey
             Dim findRow As DataRow
-            lineNumber = "13"
             ' Tax totals must be built before the blank padding rows are added below, or those
             ' empty rows would be looked up by a null Tax value.
             For Each row As DataRow In DS.Tables(0).Rows
@@ -273,7 +260,6 @@ Public Class CafeISPrint
                 dtTax.AcceptChanges()
 
             Next
-            lineNumber = "14"
             Dim numOfRows As Double = DS.Tables(0).Rows.Count
             ' Pads the product table with blank rows up to 15 lines, so 4 product rows get 11
             ' blank rows. At 15 or more rows nothing is added.
@@ -286,7 +272,6 @@ Public Class CafeISPrint
 
             ProductValPrecision = Helper.GetPrecision4Trans
             Dim ProductRatePrecison As String = Helper.GetPrecision4Reports
-            lineNumber = "15"
             ' Bill No / Date
             objTemplate.CellDCNo.Text = "CST/VAT/TAX : " & BillNumber
             objTemplate.CellDate.Text = " Invoice Date : " & billHeaderNode.Attributes("BillDate").Value
@@ -307,7 +292,6 @@ Public Class CafeISPrint
             objTemplate.cellProdDisc.DataBindings.Add("Text", DS, "Products.PDiscountPer", ProductRatePrecison)
             objTemplate.cellAmount.DataBindings.Add("Text", DS, "Products.GrossAmount") 'amt
             objTemplate.cellUnitDesc.DataBindings.Add("Text", DS, "Products.UnitDescription")
-            lineNumber = "16"
 
             ' The printed total is gross minus round-off, so 1000.40 - 0.40 prints as 1000.00.
             ' "FIXED" gives two decimals.
@@ -319,7 +303,6 @@ Public Class CafeISPrint
             objTemplate.cellTotal.Text = Format(Val(billHeaderNode.Attributes("BillAmount").Value), "FIXED")
             objTemplate.celldiscount.Text = Format(Val(billHeaderNode.Attributes("DiscountAmount").Value), "FIXED")
             objTemplate.cellrod.Text = Format(Val(billHeaderNode.Attributes("ROD").Value), "FIXED")
-            lineNumber = "17"
             ProductValPrecision = Helper.GetPrecision4Trans
             Dim fontName As String = "Tahoma"
             Dim fontSize As Integer = 8
@@ -335,7 +318,6 @@ Public Class CafeISPrint
 
                 End If
             Next
-            lineNumber = "18"
             Return objTemplate
         Catch ex As Exception
             Throw ex
