@@ -104,7 +104,6 @@ Public Class CafeISPrint
             DS.ReadXml(readStream)
 
             Dim billHeaderNode As XmlNode = BillCopyHeaderDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-            Dim billDetailsNode As XmlNodeList = BillCopyDetailDoc.DocumentElement.SelectNodes("//BillInfo/Product")
             Dim storeBrandName As String
             ' The brand name falls back to the store name when the brand attribute is empty.
             If StoreNode.Attributes("StoreBrandName").Value <> "" Then
@@ -115,8 +114,7 @@ Public Class CafeISPrint
             ' With a brand, the sign-off reads "For <brand>". Without one, it uses the Information
             ' of the setup record with SetupId 1.
             If StoreNode.Attributes("StoreBrandName").Value <> "" Then
-                Dim text As String = StoreNode.Attributes("StoreBrandName").Value
-                objTemplate.lblsignfor.Text = "For  " + text
+                objTemplate.lblsignfor.Text = "For  " + StoreNode.Attributes("StoreBrandName").Value
             Else
                 'For Local Franchisee
                 Dim setup As New Data4Sql.Setup("SetupId='1'", Con)
@@ -194,7 +192,6 @@ Public Class CafeISPrint
                     Throw New ApplicationException(tempXml + "-ssp_GetStoreDetails4PrintOut")
                 End If
                 StoreNode = StoreDetailsXml.SelectSingleNode("//StoreDetails/Store")
-                cityName = ""
                 cityName = StoreNode.Attributes("CityName").Value
                 objTemplate.CellDesgination.Text = "Destination : " & cityName
             End If
@@ -270,7 +267,6 @@ Public Class CafeISPrint
                 Next
             End If
 
-            ProductValPrecision = Helper.GetPrecision4Trans
             Dim ProductRatePrecison As String = Helper.GetPrecision4Reports
             ' Bill No / Date
             objTemplate.CellDCNo.Text = "CST/VAT/TAX : " & BillNumber
@@ -303,17 +299,10 @@ Public Class CafeISPrint
             objTemplate.cellTotal.Text = Format(Val(billHeaderNode.Attributes("BillAmount").Value), "FIXED")
             objTemplate.celldiscount.Text = Format(Val(billHeaderNode.Attributes("DiscountAmount").Value), "FIXED")
             objTemplate.cellrod.Text = Format(Val(billHeaderNode.Attributes("ROD").Value), "FIXED")
-            ProductValPrecision = Helper.GetPrecision4Trans
-            Dim fontName As String = "Tahoma"
-            Dim fontSize As Integer = 8
-            Dim F As Font = New Font(fontName, fontSize, FontStyle.Regular)
             ' Only the first tax group writes a cell, and it shows the header TotalVAT. With no
             ' tax groups, CellTaxAmt1 is not set.
             For i As Integer = 0 To (dtTax.Rows.Count - 1)
-
-                findRow = dtTax.Rows(i)
-                Dim j As Int32 = i + 1
-                If j = 1 Then
+                If i = 0 Then
                     objTemplate.CellTaxAmt1.Text = Format(Val(billHeaderNode.Attributes("TotalVAT").Value), "FIXED")
 
                 End If
