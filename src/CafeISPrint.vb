@@ -129,19 +129,17 @@ Public Class CafeISPrint
 
             End If
 
-            Dim page5 As String = Nothing
+            Dim termsPath As String = Nothing
 
             If System.IO.File.Exists(System.Web.HttpContext.Current.Server.MapPath("..\isprint\Terms\Terms.txt")) = True Then
 
-                page5 = System.Web.HttpContext.Current.Server.MapPath("..\isprint\Terms\Terms.txt")
+                termsPath = System.Web.HttpContext.Current.Server.MapPath("..\isprint\Terms\Terms.txt")
             End If
             ' The terms text is loaded only when the file exists. Otherwise the declaration label
             ' is left as designed.
-            If page5 IsNot Nothing Then
-                Using sr As New StreamReader(page5)
-                    Dim sReader As String = sr.ReadToEnd()
-
-                    objTemplate.lblDeclaration.Text = sReader
+            If termsPath IsNot Nothing Then
+                Using sr As New StreamReader(termsPath)
+                    objTemplate.lblDeclaration.Text = sr.ReadToEnd()
 
                 End Using
             End If
@@ -149,37 +147,37 @@ Public Class CafeISPrint
 
             Dim cityName As String = StoreNode.Attributes("CityName").Value
             objTemplate.cellStoreBrandName.Text = storeBrandName
-            Dim billToAddress As StringBuilder = New StringBuilder()
-            billToAddress.Append(StoreNode.Attributes("StoreName").Value + vbCrLf)
+            Dim storeAddress As StringBuilder = New StringBuilder()
+            storeAddress.Append(StoreNode.Attributes("StoreName").Value + vbCrLf)
             If StoreNode.Attributes("Address1").Value <> "" Then
-                billToAddress.Append(StoreNode.Attributes("Address1").Value + "," + vbCrLf)
+                storeAddress.Append(StoreNode.Attributes("Address1").Value + "," + vbCrLf)
             End If
             If StoreNode.Attributes("Address2").Value <> "" Then
-                billToAddress.Append(StoreNode.Attributes("Address2").Value + "," + vbCrLf)
+                storeAddress.Append(StoreNode.Attributes("Address2").Value + "," + vbCrLf)
             End If
             If StoreNode.Attributes("Address3").Value <> "" Then
-                billToAddress.Append(StoreNode.Attributes("Address3").Value + "," + vbCrLf)
+                storeAddress.Append(StoreNode.Attributes("Address3").Value + "," + vbCrLf)
             End If
             ' The city and pincode line is always written for the sender, even when either value
             ' is empty.
-            billToAddress.Append((cityName + " - ") & StoreNode.Attributes("Pincode").Value + vbCrLf)
+            storeAddress.Append((cityName + " - ") & StoreNode.Attributes("Pincode").Value + vbCrLf)
             If StoreNode.Attributes("Email").Value <> "" Then
-                billToAddress.Append("E-mail : " & StoreNode.Attributes("Email").Value + vbCrLf)
+                storeAddress.Append("E-mail : " & StoreNode.Attributes("Email").Value + vbCrLf)
             End If
 
             If StoreNode.Attributes("LandLine").Value <> "" Then
-                billToAddress.Append("Phone : " & StoreNode.Attributes("LandLine").Value + vbCrLf)
+                storeAddress.Append("Phone : " & StoreNode.Attributes("LandLine").Value + vbCrLf)
             End If
             If StoreNode.Attributes("Fax").Value <> "" Then
-                billToAddress.Append("Fax : " & StoreNode.Attributes("Fax").Value + vbCrLf)
+                storeAddress.Append("Fax : " & StoreNode.Attributes("Fax").Value + vbCrLf)
             End If
             If StoreNode.Attributes("TINNumber").Value <> "" Then
-                billToAddress.Append("TIN : " + StoreNode.Attributes("TINNumber").Value + vbCrLf)
+                storeAddress.Append("TIN : " + StoreNode.Attributes("TINNumber").Value + vbCrLf)
             End If
             If StoreNode.Attributes("CSTNumber").Value <> "" Then
-                billToAddress.Append("CST : " & StoreNode.Attributes("CSTNumber").Value + vbCrLf)
+                storeAddress.Append("CST : " & StoreNode.Attributes("CSTNumber").Value + vbCrLf)
             End If
-            objTemplate.CellStoreAddress.Text = billToAddress.ToString()
+            objTemplate.CellStoreAddress.Text = storeAddress.ToString()
             ' From here StoreNode and cityName are replaced by the receiving store, so the sender
             ' address must already be built above this point.
             If Val(billHeaderNode.Attributes("CustomerCode").Value) <> 0 Then
@@ -267,7 +265,7 @@ Public Class CafeISPrint
                 Next
             End If
 
-            Dim ProductRatePrecison As String = Helper.GetPrecision4Reports
+            Dim ReportRatePrecision As String = Helper.GetPrecision4Reports
             ' Bill No / Date
             objTemplate.CellDCNo.Text = "CST/VAT/TAX : " & BillNumber
             objTemplate.CellDate.Text = " Invoice Date : " & billHeaderNode.Attributes("BillDate").Value
@@ -284,8 +282,8 @@ Public Class CafeISPrint
 
             ' Rate and discount use the report precision format. The amount column is bound
             ' without a format.
-            objTemplate.cellRate.DataBindings.Add("Text", DS, "Products.Price", ProductRatePrecison)
-            objTemplate.cellProdDisc.DataBindings.Add("Text", DS, "Products.PDiscountPer", ProductRatePrecison)
+            objTemplate.cellRate.DataBindings.Add("Text", DS, "Products.Price", ReportRatePrecision)
+            objTemplate.cellProdDisc.DataBindings.Add("Text", DS, "Products.PDiscountPer", ReportRatePrecision)
             objTemplate.cellAmount.DataBindings.Add("Text", DS, "Products.GrossAmount") 'amt
             objTemplate.cellUnitDesc.DataBindings.Add("Text", DS, "Products.UnitDescription")
 
