@@ -231,8 +231,8 @@ Public Class CafeISPrint
                 objTemplate.cellCusAddress.Text = AddressString.ToString()
             End If
             Dim dtTax As DataTable = New DataTable("TaxTable")
-            dtTax.Columns.Add(New DataColumn("TaxDesc", System.Type.[GetType]("System.String")))
-            dtTax.Columns.Add(New DataColumn("TaxAmt", System.Type.[GetType]("System.Decimal")))
+            dtTax.Columns.Add(New DataColumn("TaxDesc", GetType(String)))
+            dtTax.Columns.Add(New DataColumn("TaxAmt", GetType(Decimal)))
             Dim primaryKey(1) As DataColumn
             primaryKey(0) = dtTax.Columns("TaxDesc")
             dtTax.PrimaryKey = primaryKey
@@ -243,7 +243,7 @@ Public Class CafeISPrint
                 ' TaxDesc is the primary key, so Find groups lines by their Tax text. Two products
                 ' with the same Tax value and amounts 10 and 2.50 give one row of 12.50.
                 findRow = dtTax.Rows.Find(row("Tax"))
-                If Not (findRow Is Nothing) Then
+                If findRow IsNot Nothing Then
                     findRow.Item(1) = Val(findRow(1)) + Val(row("TaxAmount"))
                 Else
                     '' add new
@@ -272,7 +272,7 @@ Public Class CafeISPrint
 
             'bind
             objTemplate.DataSource = DS
-            objTemplate.DataMember = ("Products")
+            objTemplate.DataMember = "Products"
 
             objTemplate.cellProductCode.DataBindings.Add("Text", DS, "Products.ProductCode")
             objTemplate.cellProductName.DataBindings.Add("Text", DS, "Products.ProductName")
@@ -289,7 +289,7 @@ Public Class CafeISPrint
 
             ' The printed total is gross minus round-off, so 1000.40 - 0.40 prints as 1000.00.
             ' "FIXED" gives two decimals.
-            objTemplate.CellTotalAmount.Text = Format((Val(billHeaderNode.Attributes("GrossAmount").Value) - Val(billHeaderNode.Attributes("ROD").Value)), "FIXED")
+            objTemplate.CellTotalAmount.Text = Format(Val(billHeaderNode.Attributes("GrossAmount").Value) - Val(billHeaderNode.Attributes("ROD").Value), "FIXED")
             objTemplate.cellTotalQty.Text = Val(billHeaderNode.Attributes("TotalQuantity").Value)
             ' Words are built from the raw BillAmount attribute text, not from the formatted
             ' value.
